@@ -1,0 +1,7 @@
+''' <summary>
+''' Pairs with the designer half, which supplies the Form base and controls.
+''' </summary>
+Class Main01
+
+
+End Class
