@@ -101,7 +101,7 @@ Public Class ControlForm
                                    l_mainTblRow.rokuyou)
             If Not l_mainTblRow.IsholidayNull Then l_msg &= l_mainTblRow.holiday & vbCrLf
             If l_mainTblRow.sekkiFlag Then l_msg &= l_mainTblRow.sekkiName & vbCrLf
-            If l_mainTblRow.moonPhaseEnum <> eumMoonPhase.NOTHING Then _
+            If l_mainTblRow.moonPhaseEnum <> Moon.MoonPhaseEnum.None Then _
                 l_msg &= l_mainTblRow.moonPhaseName & vbCrLf
 
             ' Order is max/min/avg, e.g. "30.1℃/22.3℃/26.0℃（例年）", to match the layout of txtDummy.

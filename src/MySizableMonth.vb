@@ -6,7 +6,7 @@ Imports System.ComponentModel
 Public Class MySizableMonth
 
     <Browsable(True)> _
-    Public Overrides Property Text As String
+    Public Overrides Property Text As String = ""
 
     Private Sub MySizableMonth_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
