@@ -96,6 +96,7 @@ Partial Class DatMaker02
         '
         'dgvSpot01
         '
+        Me.dgvSpot01.AllowUserToAddRows = False
         Me.dgvSpot01.AutoGenerateColumns = False
         Me.dgvSpot01.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvSpot01.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AltitudeDataGridViewTextBoxColumn, Me.CodeDataGridViewTextBoxColumn, Me.URLDataGridViewTextBoxColumn, Me.PrefectureNameDataGridViewTextBoxColumn, Me.PrecchDataGridViewTextBoxColumn, Me.KanaNameDataGridViewTextBoxColumn, Me.LatitudeDataGridViewTextBoxColumn, Me.BlockchDataGridViewTextBoxColumn, Me.ObservatoryStringDataGridViewTextBoxColumn, Me.LongitudeDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn, Me.ObservatoryEnumDataGridViewTextBoxColumn, Me.ObservatoryURLStringDataGridViewTextBoxColumn})

@@ -51,7 +51,6 @@ Public Class DatMaker03
 
         ' Each run replaces the buffer contents instead of adding to them.
         m_weathers_buffer.Clear()
-        bsSpot02.MoveFirst()
 
         ' The writer below opens URL.lst in append mode, so deleting it first keeps earlier runs'
         ' URLs out of the list.
@@ -64,7 +63,7 @@ Public Class DatMaker03
         Dim w_url As String
 
         Do
-            w_spot = bsSpot02.Current
+            w_spot = m_spots_selected(w_idx)
 
             Select Case CInt(e.Argument)
                 Case 1  'HTTPダウンロード非推奨
@@ -118,11 +117,9 @@ Public Class DatMaker03
             End If
 
 
-            ' The loop checks for the last position before MoveNext, so each selected spot from
-            ' the first (set at 945) is handled exactly once.
-            If bsSpot02.Position = bsSpot02.Count - 1 Then : Exit Do : End If
-
-            bsSpot02.MoveNext()
+            ' The selected spots are read by index, not by moving bsSpot02, so this worker thread
+            ' never moves the grid; each selected spot is handled exactly once.
+            If w_idx = m_spots_selected.Count - 1 Then : Exit Do : End If
 
             ' VB's "/" divides as floating point and the result is rounded to Integer. With 4
             ' spots this reports 0, 25 and 50, and the completed handler sets 100.
