@@ -52,9 +52,9 @@ Partial Class MainTblViewer
         CType(Me.MainTblBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         'MainTblDataGridView
+        Me.MainTblDataGridView.AllowUserToAddRows = False
         Me.MainTblDataGridView.AutoGenerateColumns = False
         Me.MainTblDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.YmdDataGridViewTextBoxColumn, Me.HolidayDataGridViewTextBoxColumn, Me.RokuyouDataGridViewTextBoxColumn, Me.SekkiNameDataGridViewTextBoxColumn, Me.SekkiFlagDataGridViewCheckBoxColumn, Me.MaxTemperatureDataGridViewTextBoxColumn, Me.MinTemperatureDataGridViewTextBoxColumn, Me.AvgTemperatureDataGridViewTextBoxColumn, Me.PrecipitationDataGridViewTextBoxColumn, Me.SunRiseDataGridViewTextBoxColumn, Me.SunSetDataGridViewTextBoxColumn, Me.MoonAgeDataGridViewTextBoxColumn, Me.MoonPhaseNameDataGridViewTextBoxColumn, Me.KyurekiDataGridViewTextBoxColumn, Me.YohouDataGridViewTextBoxColumn, Me.PercentDataGridViewTextBoxColumn})
-        Me.MainTblDataGridView.DataSource = Me.MainTblBindingSource
         Me.MainTblDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MainTblDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.MainTblDataGridView.Name = "MainTblDataGridView"

@@ -5,6 +5,8 @@ Public Class MainTblViewer
         MyDataSets.Deserialize()
 
         MainTblBindingSource.DataSource = MyDataSets.MainTbl
+        ' The grid is bound after its source holds the table, so that its columns find their fields.
+        MainTblDataGridView.DataSource = MainTblBindingSource
 
         ' The dictionary acts as a set, so each spot code is added once. Only spots that have
         ' weather data appear in the combo.
@@ -82,6 +84,9 @@ Public Class MainTblViewer
         ' Both ends of the range are included, so From = To yields one row.
         Do While DateTime.Compare(w_Date, p_toDate) <= 0
             w_Row = MyDataSets.MainTbl.NewRow
+
+            'MainTbl.keyDate
+            w_Row.keyDate = w_Date.ToString("yyyy/MM/dd")
 
             'MainTbl.ymd
             w_Row.ymd = w_Date.ToString("yyyy/MM/dd (ddd)")
