@@ -111,8 +111,8 @@ Public Class ControlForm
                                    l_mainTblRow.avgTemperature)
         End If
         ' A Shared method has no Me, so this goes through the ControlForm default instance, the
-        ' one loaded at startup.
-        ControlForm.NotifyIcon1.Text = l_msg
+        ' one loaded at startup. The tray takes at most 63 characters.
+        ControlForm.NotifyIcon1.Text = Strings.Left(l_msg, 63)
         ControlForm.txtDummy.Text = l_msg
 
     End Sub
@@ -192,6 +192,10 @@ Public Class ControlForm
 
 
     Public Shared Sub proc_ApplicationExit()
+        ' The open view is closed first, so that it records its place before the settings are
+        ' saved and does not use this form after it is closed.
+        If Not Calendar Is Nothing Then Calendar.Close()
+        If Not Daylist Is Nothing Then Daylist.Close()
         ' Settings are saved before closing, while the shared fields still hold the last positions
         ' and options.
         My.Settings.CalendarLocation = _CalendarLocation
@@ -201,9 +205,9 @@ Public Class ControlForm
         My.Settings.MonthsRange = MyDataSets.MonthsRange
         My.Settings.Save()
 
-        ControlForm.Close()
         ' Hiding the icon removes it from the tray at once instead of leaving a stale icon.
         ControlForm.NotifyIcon1.Visible = False
+        ControlForm.Close()
         Application.Exit()
     End Sub
 

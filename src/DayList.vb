@@ -17,10 +17,11 @@ Public Class Daylist
         Me.Size = ControlForm.DayListSize 'フォームのサイズを復元
 
         MyDataSets.Make_MainTbl(MyDataSets.Block_Name, MyDataSets.DisplayMonth, MyDataSets.MonthsRange) 'ｶﾚﾝﾀﾞｰデータをメモリに読み込む
-        DataGridView1.DataSource = MainTblDataTableBindingSource
         ' The table is loaded before binding and rows are selected after it, because the selection
-        ' needs the rows to exist.
+        ' needs the rows to exist. The source holds the table before the grid is bound to it, so
+        ' that the grid's columns find their fields.
         MainTblDataTableBindingSource.DataSource = MyDataSets.MainTbl
+        DataGridView1.DataSource = MainTblDataTableBindingSource
         proc_DGV_RowSelect()
         tslblDate.Text = DateRangeStr
         tslblSpot.Text = String.Format("[{0}]", MyDataSets.Block_Name)

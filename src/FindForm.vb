@@ -37,6 +37,9 @@ Public Class FindForm
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        ' The combos show FindDateYear and FindDateMonth, which are read-only, so FindDate takes
+        ' the chosen year and month here.
+        _FindDate = New DateTime(CInt(Me.cmbYear.SelectedItem), CInt(Me.cmbMonth.SelectedItem), 1)
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 End Class

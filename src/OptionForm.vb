@@ -21,8 +21,6 @@ Public Class OptionForm
     End Property
 
     Private Sub OptionForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        OptionFormBindingSource.DataSource = Me
-
         For Each intTemp As Integer In New List(Of Integer)(MyDataSets.MonthsRanges)
             cmbMonthsRange.Items.Add(intTemp)
         Next
@@ -31,6 +29,9 @@ Public Class OptionForm
         For Each strSpot As String In MyDataSets.DataExistSpots
             cmbSpot.Items.Add(strSpot)
         Next
+
+        ' Bound only after the items exist, so the current range and spot are selected.
+        OptionFormBindingSource.DataSource = Me
 
     End Sub
 

@@ -67,7 +67,7 @@ Public Class SunTime
             alpha = calc_alpha(T, c_k)
             delta = calc_delta(T, c_k)
             theta = calc_theta(T, Th, p_longitude)
-            k = calc_k(RR, So, RR, Po, p_twilight)
+            k = calc_k(r, So, RR, Po, p_twilight)
             tk = calc_tk(c_k, k, delta, p_latitude, p_sunStatus)
 
             ' The gap between the wanted hour angle tk and the current one (theta - alpha), in

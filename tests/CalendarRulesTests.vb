@@ -54,4 +54,35 @@ Public Class CalendarRulesTests
         Assert.Equal("2020/02/01", MyDataSets.MainTbl(0).keyDate)
     End Sub
 
+    <Fact>
+    Public Sub Make_MainTbl_SpansTheMonthsAroundAndTakesTheSpotsColumns()
+        MyDataSets.Deserialize()
+        Assert.True(MyDataSets.Make_MainTbl("大阪", New Date(2020, 12, 31), 2))
+        Assert.Equal(151, MyDataSets.MainTbl.Rows.Count)
+        Assert.Equal("2020/10/01", MyDataSets.MainTbl(0).keyDate)
+        Assert.Equal("2021/02/28", MyDataSets.MainTbl(150).keyDate)
+        Dim l_osaka = MyDataSets.MainTbl.FindBykeyDate("2020/12/31")
+        Assert.Equal("2020/12/31 (木)", l_osaka.ymd)
+        Assert.Equal(11.0, l_osaka.maxTemperature)
+        Assert.Equal("07:04", l_osaka.sunRise)
+
+        ' Two spots are named 佐賀: the one of 佐賀県 (47813) is taken.
+        MyDataSets.Make_MainTbl("佐賀", New Date(2020, 12, 31), 0)
+        Dim l_saga = MyDataSets.MainTbl.FindBykeyDate("2020/12/31")
+        Dim l_weather = MyDataSets.Weathers.Find(Function(w) w.SpotCode = "47813" And w.Date = 1231)
+        Assert.Equal(l_weather.MaxTemperature, l_saga.maxTemperature)
+        Assert.Equal("07:22", l_saga.sunRise)
+    End Sub
+
+    <Fact>
+    Public Sub DateRangeStr_AddsTheRangeWhenThereIsOne()
+        MyDataSets.DisplayMonth = New Date(2020, 3, 15)
+        Using l_list As New Daylist
+            MyDataSets.MonthsRange = 0
+            Assert.Equal("2020年03月", l_list.DateRangeStr)
+            MyDataSets.MonthsRange = 6
+            Assert.Equal("2020年03月（前後6ヶ月）", l_list.DateRangeStr)
+        End Using
+    End Sub
+
 End Class
