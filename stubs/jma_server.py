@@ -125,13 +125,13 @@ def daily(monthly, month, day):
 
 def normals(block, month):
     station = next(s for _, stations in AREAS.values() for s in stations if s[1] == block)
-    kind, name, precipitation = station[0], station[2], station[7]
+    name, precipitation = station[2], station[7]
+    per_day = None if precipitation is None else [p / d for p, d in zip(precipitation, DAYS)]
+    row = '<tr class="mtx">' if station[0] == "s" else '<tr class="mtx" style="text-align:center">'
     rows = ""
     for day in range(1, DAYS[month - 1] + 1):
-        cells = ["///" if precipitation is None else
-                 f"{daily([p / d for p, d in zip(precipitation, DAYS)], month, day):.1f}"]
+        cells = ["///" if per_day is None else f"{daily(per_day, month, day):.1f}"]
         cells += [f"{daily(values, month, day):.1f}" for values in station[8:11]]
-        row = '<tr class="mtx">' if kind == "s" else '<tr class="mtx" style="text-align:center">'
         rows += row + f"<td>{day}日</td>" + "".join(f"<td>{c}</td>" for c in cells) + "</tr>\n"
     return (f'<html><body><table class="data2_s" summary="平年値"><caption>{name} {month}月 日ごとの平年値</caption>\n'
             '<tr><th></th><th>降水量(mm)</th><th>平均気温(℃)</th><th>最高気温(℃)</th><th>最低気温(℃)</th></tr>\n'
