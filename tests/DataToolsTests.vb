@@ -1,5 +1,5 @@
 ''' <summary>
-''' The embedded data sets and the tools that read them: MainTblViewer, TEST1 and Main01.
+''' The embedded data sets and the tools that read them: MainTblViewer, DatMaker03, TEST1 and Main01.
 ''' </summary>
 Public Class DataToolsTests
 
@@ -59,6 +59,19 @@ Public Class DataToolsTests
             l_form.tstxtTo.Text = "2020/03/01"
             Assert.Equal("日付範囲エラー", MessageOf(AddressOf l_form.tsbtn01.PerformClick))
             Assert.Equal(11, l_grid.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DatMaker03_ListsTheStationsOfTheAreaWhoseButtonIsClicked()
+        Using l_form As New DatMaker03
+            l_form.Show()
+            l_form.dgvPrefecture.CurrentCell = l_form.dgvPrefecture.Rows(2).Cells(l_form.prefBtn.Index)
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                .Invoke(l_form.dgvPrefecture, {New DataGridViewCellEventArgs(l_form.prefBtn.Index, 2)})
+
+            Assert.Equal({"大阪", "堺"}, l_form.dgvSpot01.Rows.Cast(Of DataGridViewRow) _
+                         .Select(Function(r) r.Cells(l_form.NameDataGridViewTextBoxColumn1.Name).Value).ToArray)
         End Using
     End Sub
 
