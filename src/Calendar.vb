@@ -56,9 +56,9 @@ Public Class Calendar
         Next
 
         ' Both fonts are derived from lblWeek1, so day cells follow the header font family and
-        ' size.
-        Dim normal_font As New Font(lblWeek1.Font, FontStyle.Regular)
-        Dim bold_font As New Font(lblWeek1.Font, FontStyle.Bold)
+        ' size. They are Static, so each redraw reuses the two fonts made at the first one.
+        Static normal_font As New Font(lblWeek1.Font, FontStyle.Regular)
+        Static bold_font As New Font(lblWeek1.Font, FontStyle.Bold)
         For Each lbl As Label In m_day_ctls
             Dim current As DateTime = CType(lbl.Tag, DateTime)
             ' Comparing formatted dates ignores the time part, so only today's cell turns bold.
@@ -245,14 +245,19 @@ Public Class Calendar
 
     Private Sub Calendar_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         If Me.WindowState = FormWindowState.Minimized Then
-            ' Minimizing closes the form instead, so FormClosing still records the location.
+            ' Minimizing closes the form instead, so FormClosing still records the location it
+            ' had before.
             Me.Close()
         End If
     End Sub
 
     Private Sub Calendar_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        '終了時、現在位置を記録
-        My.Forms.ControlForm.CalendarLocation = Me.Location
+        '終了時、現在位置を記録 (最小化中は元の位置)
+        If Me.WindowState = FormWindowState.Minimized Then
+            My.Forms.ControlForm.CalendarLocation = Me.RestoreBounds.Location
+        Else
+            My.Forms.ControlForm.CalendarLocation = Me.Location
+        End If
     End Sub
 #End Region
 

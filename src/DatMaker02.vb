@@ -29,8 +29,8 @@ Public Class DatMaker02
     End Sub
 
     ''' <summary>
-    ''' Runs on the worker thread; spots are appended to the list bound to grid 1, which is redrawn
-    ''' only in ProgressChanged.
+    ''' Runs on the worker thread; each prefecture's spots are handed to ProgressChanged, which
+    ''' appends them to the list bound to grid 1 and redraws it.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         ' Prefecturesについて全部ループ
@@ -50,10 +50,8 @@ Public Class DatMaker02
 
             System.Threading.Thread.Sleep(100)
 
-            MyDataSets.Spots.AddRange(_Spots)
-
             ' 途中経過表示
-            Me.BackgroundWorker1.ReportProgress(CInt(100 * i / MyDataSets.Prefectures.Count))
+            Me.BackgroundWorker1.ReportProgress(CInt(100 * i / MyDataSets.Prefectures.Count), _Spots.ToArray)
 
             ' 番号
             i = i + 1
@@ -65,9 +63,13 @@ Public Class DatMaker02
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' Progress is reported before i increments, so the last report is below 100 (47
         ' prefectures: 100*46/47 = 97); this completes the bar.
-        Me.ToolStripProgressBar1.Value = 100
+        If e.Error Is Nothing Then
+            Me.ToolStripProgressBar1.Value = 100
 
-        MsgBox("終了しました")
+            MsgBox("終了しました")
+        Else
+            MsgBox("取得失敗：" + e.Error.Message)
+        End If
         Me.tsSpot01.Enabled = True
 
 
@@ -75,6 +77,7 @@ Public Class DatMaker02
 
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
         Me.ToolStripProgressBar1.ProgressBar.Value = e.ProgressPercentage
+        MyDataSets.Spots.AddRange(CType(e.UserState, Spot()))
         Me.bsSpot01.ResetBindings(False)
         Me.dgvSpot01.Refresh()
 

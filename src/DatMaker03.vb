@@ -24,6 +24,8 @@ Public Class DatMaker03
         tsSpot02.Enabled = False
         tsWeather01.Enabled = False
         tsWeather02.Enabled = False
+        ' The worker reads the selection, so the side that changes it stays disabled too.
+        SplitContainer1.Panel1.Enabled = False
 
         ' The argument selects the mode in DoWork: 1 downloads, 2 reads the cache, 3 writes URLs.
         BackgroundWorker1.RunWorkerAsync(1)
@@ -33,6 +35,7 @@ Public Class DatMaker03
         tsSpot02.Enabled = False
         tsWeather01.Enabled = False
         tsWeather02.Enabled = False
+        SplitContainer1.Panel1.Enabled = False
 
         BackgroundWorker1.RunWorkerAsync(2)
     End Sub
@@ -41,6 +44,7 @@ Public Class DatMaker03
         tsSpot02.Enabled = False
         tsWeather01.Enabled = False
         tsWeather02.Enabled = False
+        SplitContainer1.Panel1.Enabled = False
 
         BackgroundWorker1.RunWorkerAsync(3)
     End Sub
@@ -48,9 +52,12 @@ Public Class DatMaker03
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim w_weathers As New List(Of Weather)
         Dim w_spot As Spot
+        Dim w_buffer As New List(Of Weather)
 
-        ' Each run replaces the buffer contents instead of adding to them.
-        m_weathers_buffer.Clear()
+        ' Each run replaces the buffer contents instead of adding to them. The rows are gathered
+        ' in w_buffer, and RunWorkerCompleted puts them in the buffer that dgvWeather01 shows.
+        e.Result = w_buffer
+        If m_spots_selected.Count = 0 Then Exit Sub
 
         ' The writer below opens URL.lst in append mode, so deleting it first keeps earlier runs'
         ' URLs out of the list.
@@ -75,7 +82,7 @@ Public Class DatMaker03
                 Case 2  'キャッシュを処理
 
                     Dim w_ProjPath As String
-                    w_ProjPath = "file:///C:\Users\demo_user\Documents\Visual Studio 2005\Projects\SolviRia\SolviRia\気象庁キャッシュ\www.data.jma.go.jp\obd\stats\etrn\view"
+                    w_ProjPath = "file:///" + MyTools.CommonProc.GetProjectPath() + "\気象庁キャッシュ\www.data.jma.go.jp\obd\stats\etrn\view"
                     ' Backslashes become slashes so the path can be used as a file URL.
                     w_ProjPath = Replace(w_ProjPath, "\", "/")
 
@@ -113,7 +120,7 @@ Public Class DatMaker03
                     MsgBox("取得失敗：" + w_spot.Name)
                 End If
 
-                m_weathers_buffer.AddRange(w_weathers)
+                w_buffer.AddRange(w_weathers)
             End If
 
 
@@ -152,14 +159,21 @@ Public Class DatMaker03
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        ToolStripProgressBar1.Value = 100
+        If e.Error IsNot Nothing Then
+            MsgBox("取得失敗：" + e.Error.Message)
+        Else
+            ToolStripProgressBar1.Value = 100
+            m_weathers_buffer.Clear()
+            m_weathers_buffer.AddRange(CType(e.Result, List(Of Weather)))
 
-        ' The bound lists are plain List(Of T) and raise no change events, so bindings must be
-        ' reset by hand.
-        bsWeather01.ResetBindings(False)
-        dgvWeather01.Refresh()
-        MsgBox("終了しました")
+            ' The bound lists are plain List(Of T) and raise no change events, so bindings must be
+            ' reset by hand.
+            bsWeather01.ResetBindings(False)
+            dgvWeather01.Refresh()
+            MsgBox("終了しました")
+        End If
 
+        SplitContainer1.Panel1.Enabled = True
         tsSpot02.Enabled = True
         tsWeather01.Enabled = True
         tsWeather02.Enabled = True

@@ -195,8 +195,10 @@ Public Class Daylist
                 ' The text starts 18 pixels in so it sits to the right of the 16-pixel image drawn
                 ' at X+1.
                 Dim stringPoint As New PointF(e.CellBounds.X + 18, e.CellBounds.Y)
-                Dim p As New Pen(New SolidBrush(DataGridView1.GridColor))
-                e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), e.CellBounds)
+                Dim p As New Pen(DataGridView1.GridColor)
+                Using backBrush As New SolidBrush(e.CellStyle.BackColor)
+                    e.Graphics.FillRectangle(backBrush, e.CellBounds)
+                End Using
                 e.Graphics.DrawLine(p, e.CellBounds.Left, e.CellBounds.Bottom - 1, e.CellBounds.Right - 1, e.CellBounds.Bottom - 1)
                 e.Graphics.DrawLine(p, e.CellBounds.Right - 1, e.CellBounds.Top, e.CellBounds.Right - 1, e.CellBounds.Bottom)
 
@@ -232,6 +234,7 @@ Public Class Daylist
                 Dim moonPhaseName As String = CStr(DataGridView1.Rows(e.RowIndex).Cells(MoonPhaseNameDataGridViewTextBoxColumn.Name).Value)
                 e.Graphics.DrawString(moonPhaseName, wetFont, textBrush, stringPoint.X, stringPoint.Y + 3)
                 e.Graphics.DrawImage(moonImage, e.CellBounds.X + 1, e.CellBounds.Y + 1)
+                wetFont.Dispose() : textBrush.Dispose() : p.Dispose() : moonImage.Dispose()
                 ' Setting Handled stops the grid's own painting, so the background and the bottom
                 ' and right grid lines above must be drawn here or the cell would lose them.
                 e.Handled = True
@@ -242,15 +245,20 @@ Public Class Daylist
     Private Sub Daylist_Resize(sender As Object, e As System.EventArgs) Handles MyBase.Resize
         '最小化されたら閉じる
         If Me.WindowState = FormWindowState.Minimized Then
-            ' Minimizing closes this window, which in turn saves its position and size in
-            ' FormClosing.
+            ' Minimizing closes this window, which in turn saves the position and size it had
+            ' before in FormClosing.
             Me.Close()
         End If
     End Sub
 
     Private Sub Daylist_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        'フォームの位置とサイズを保存
-        ControlForm.DayListLocation = Me.Location
-        ControlForm.DayListSize = Me.Size
+        'フォームの位置とサイズを保存 (最小化中は元の位置とサイズ)
+        If Me.WindowState = FormWindowState.Minimized Then
+            ControlForm.DayListLocation = Me.RestoreBounds.Location
+            ControlForm.DayListSize = Me.RestoreBounds.Size
+        Else
+            ControlForm.DayListLocation = Me.Location
+            ControlForm.DayListSize = Me.Size
+        End If
     End Sub
 End Class

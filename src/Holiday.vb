@@ -139,6 +139,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
         ' Output is read to the end before waiting, so a full pipe buffer cannot block the child
         ' process.
         objProcess.WaitForExit()
+        objProcess.Dispose()
 
         p_result = lResult
 

@@ -89,7 +89,7 @@ Public Class MainTblViewer
             w_Row.keyDate = w_Date.ToString("yyyy/MM/dd")
 
             'MainTbl.ymd
-            w_Row.ymd = w_Date.ToString("yyyy/MM/dd (ddd)")
+            w_Row.ymd = w_Date.ToString("yyyy/MM/dd (ddd)", w_CultureInfo)
 
             'MainTbl.holiday
             Dim w_Holiday As Holiday

@@ -296,6 +296,7 @@ Public Class Moon
         ' Output is read to the end before waiting, so a full pipe buffer cannot block the child
         ' process.
         objProcess.WaitForExit()
+        objProcess.Dispose()
 
         p_result = lResult
 

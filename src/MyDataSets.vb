@@ -87,7 +87,7 @@ Public Class MyDataSets
         Do While workDate <= EndDate
             Dim workrow As GarteVioDataSet.mainTblRow = CType(MainTbl.NewRow, GarteVioDataSet.mainTblRow)
             workrow.keyDate = workDate.ToString("yyyy/MM/dd")
-            workrow.ymd = workDate.ToString("yyyy/MM/dd (ddd)")
+            workrow.ymd = workDate.ToString("yyyy/MM/dd (ddd)", ci)
             workrow.dayOfWeek = CShort(workDate.DayOfWeek)
 
             ' Holidays and moons are keyed by the date as an integer, e.g. 20200320.

@@ -91,6 +91,9 @@ Public Class MySizableDate
                               l_Brush, _
                               l_rec, _
                               l_strCenter)
+        l_font.Dispose()
+        l_Brush.Dispose()
+        l_strCenter.Dispose()
     End Sub
 
 End Class

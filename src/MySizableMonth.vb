@@ -52,6 +52,9 @@ Public Class MySizableMonth
                               l_Brush, _
                               l_rec, _
                               l_strCenter)
+        l_font.Dispose()
+        l_Brush.Dispose()
+        l_strCenter.Dispose()
 
     End Sub
 

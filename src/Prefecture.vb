@@ -91,7 +91,9 @@ Public Class Prefecture
 
         ' DownloadString decodes the page with WebClient.Encoding, which is the system default
         ' code page unless it is set.
-        l_content = l_client.DownloadString(AllPrefecturesURL)
+        Using l_client
+            l_content = l_client.DownloadString(AllPrefecturesURL)
+        End Using
 
         '<map name="point">
         '<area shape="rect" coords="571,95,608,136" href="/obd/stats/etrn/select/prefecture.php?prec_no=77&amp;block_no=&amp;block_ch=&amp;year=&amp;month=&amp;day=&amp;view=" alt="室蘭">
@@ -164,7 +166,7 @@ Public Class Prefecture
 
         Dim l_str As String
 
-        l_str = "alt=""(?<w_str_name>.*?)"".*href=""(?<w_str_URL>.*?)"""
+        l_str = "href=""(?<w_str_URL>.*?)"".*alt=""(?<w_str_name>.*?)"""
 
         Dim l_reg As Regex
 

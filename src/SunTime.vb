@@ -56,9 +56,9 @@ Public Class SunTime
         Dim T, ramda, r, e, alpha, delta, k, tk, theta As Double
 
 
-        ' The test is signed. The loop repeats only while the step is above +0.00005 day (about
-        ' 4.3 s). A zero, negative or NaN step ends it.
-        Do While (diff > 0.00005)
+        ' The loop repeats while the step, either way, is above 0.00005 day (about 4.3 s). A NaN
+        ' step ends it.
+        Do While (Math.Abs(diff) > 0.00005)
             ' T counts 365.25-day years from the calc_JK base, not centuries.
             T = ((JK + Th + d) / 365.25)
             ramda = calc_ramda(T, c_k)
@@ -74,9 +74,9 @@ Public Class SunTime
             ' degrees, divided by 360 gives a fraction of a day.
             diff = theta - alpha
             diff = (tk - diff) / 360
-            ' Subtracting Fix(Th) keeps Th below one day. When Th ≥ 1, the step becomes ≤ -1,
-            ' which ends the loop.
-            diff = diff - Fix(Th)
+            ' theta - alpha may be a whole turn out, so whole days are taken off the step; Th
+            ' then stays on the asked day.
+            diff = diff - Math.Round(diff)
             Th = Th + diff
 
         Loop
@@ -127,9 +127,9 @@ Public Class SunTime
         Dim JK As Double
         ' Example for 2000-03-01: Y = 0 and M = 3, so 90 + 1 - 33.875 + Fix(2.4) = 59.125.
         JK = JK + (365 * Y + 30 * M + D - 33.875 + Fix(3 * (M + 1) / 5))
-        ' A leap day is added every 4 years, with no century rule. Fix truncates toward zero for
-        ' years before 2000.
-        JK = JK + Fix(Y / 4)
+        ' A leap day is added every 4 years, with no century rule. Int rounds down, so years
+        ' before 2000 count their leap days too.
+        JK = JK + Int(Y / 4)
 
         Return JK
     End Function

@@ -48,13 +48,15 @@ Public Class TEST1
 
 
         'セルの背景
+        Dim backBrush As New SolidBrush(e.CellStyle.BackColor)
         e.Graphics.FillRectangle( _
-            New SolidBrush(e.CellStyle.BackColor), _
+            backBrush, _
             e.CellBounds)
+        backBrush.Dispose()
 
         ' The default border is suppressed, so only the bottom and right grid lines are redrawn;
         ' neighbouring cells supply the top and left.
-        pen = New Pen(New SolidBrush(Tw01DataGridView.GridColor))
+        pen = New Pen(Tw01DataGridView.GridColor)
 
         ' Draw the bottom
         e.Graphics.DrawLine(pen, _
@@ -64,6 +66,7 @@ Public Class TEST1
         e.Graphics.DrawLine(pen, _
             e.CellBounds.Right - 1, e.CellBounds.Top, _
             e.CellBounds.Right - 1, e.CellBounds.Bottom)
+        pen.Dispose()
 
 
         '画像セット
@@ -223,6 +226,8 @@ Public Class TEST1
             ToolStripTextBox1.Focus()
             Exit Sub
         End If
+
+        proc_make_Moon()
 
     End Sub
 

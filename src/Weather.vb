@@ -245,9 +245,9 @@ Public Class Weather
 
             Select Case obsType
                 Case Spot.ObservatoryEnumType.Amedas
-                    oWeather = proc_parse_column_sfc(spotCode, nReadMonth, sColumns)
-                Case Spot.ObservatoryEnumType.SFC
                     oWeather = proc_parse_column_amd(spotCode, nReadMonth, sColumns)
+                Case Spot.ObservatoryEnumType.SFC
+                    oWeather = proc_parse_column_sfc(spotCode, nReadMonth, sColumns)
                 Case Else
                     oWeather = Nothing
             End Select

@@ -40,6 +40,13 @@ Public Class CalendarRulesTests
         Assert.True(l_june.TimeOfDay < l_december.TimeOfDay)
         Assert.InRange(l_june.Hour, 4, 4)
         Assert.InRange(l_set.Hour, 18, 19)
+
+        ' Within half a minute of an almanac's 06:12:46 and 17:36:15: the day before 2000-03-01
+        ' has its own sun, and a sunset is not the next day's.
+        Dim l_leapDay = SunTime.getSuntime(2000, 2, 29, SunTime.SunStatus.Sunrise, SunTime.Twilight.None, 139.69, 35.69)
+        Assert.InRange(l_leapDay.TimeOfDay, New TimeSpan(6, 12, 30), New TimeSpan(6, 13, 0))
+        Dim l_march = SunTime.getSuntime(2000, 3, 1, SunTime.SunStatus.Sunset, SunTime.Twilight.None, 139.69, 35.69)
+        Assert.InRange(l_march.TimeOfDay, New TimeSpan(17, 36, 0), New TimeSpan(17, 36, 30))
     End Sub
 
     <Fact>

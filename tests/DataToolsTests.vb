@@ -87,6 +87,12 @@ Public Class DataToolsTests
             Assert.Equal("日付形式エラー", MessageOf(AddressOf l_form.ToolStripButton1.PerformClick))
             l_form.ToolStripTextBox1.Text = "2007-7-1"
             Assert.Equal("日付範囲エラー", MessageOf(AddressOf l_form.ToolStripButton2.PerformClick))
+            ' シリアライズ computes the moons of the range and saves them.
+            l_form.ToolStripTextBox1.Text = "2007-6-28"
+            IO.File.Delete("MoonDat")
+            Assert.Equal("終了しました", MessageOf(AddressOf l_form.ToolStripButton2.PerformClick))
+            Assert.True(IO.File.Exists("MoonDat"))
+            IO.File.Delete("MoonDat")
             l_form.Close()
         End Using
         ' The order is kept too (Mono's grid moves a column one place short when its DisplayIndex

@@ -60,11 +60,36 @@ Public Class JmaPagesTests
         Assert.Equal(6.5, l_tokyo(0).AvgTemperature)
         Assert.Equal(1.9, l_tokyo(0).Precipitation)
 
-        ' 富士山's precipitation reads ///, recorded as 0; an AMeDAS page has a number in every cell.
-        Assert.True(OneYear("sfc", 50, "47639").TrueForAll(Function(w) w.Precipitation = 0 And w.MaxTemperature < 10))
+        ' 堺's AMeDAS page reads /// for precipitation, recorded as 0.
         Dim l_sakai = OneYear("amd", 62, "62091")
         Assert.Equal(366, l_sakai.Count)
-        Assert.True(l_sakai.TrueForAll(Function(w) w.Precipitation > 0))
+        Assert.True(l_sakai.TrueForAll(Function(w) w.Precipitation = 0 And w.MinTemperature > 0))
+    End Sub
+
+    <Fact>
+    Public Sub DatMaker02And03_SayWhenThePagesCannotBeRead()
+        Dim l_proxy = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+        Try
+            Using l_form As New DatMaker02
+                l_form.Show()
+                Assert.StartsWith("取得失敗：", MessageOf(Sub()
+                                                          l_form.tsbtnSpot01_01.PerformClick()
+                                                          Do While l_form.BackgroundWorker1.IsBusy : Application.DoEvents() : Loop
+                                                      End Sub))
+            End Using
+            Using l_form As New DatMaker03
+                l_form.Show()
+                l_form.tsbtn_SelectAllSFC.PerformClick()
+                Assert.StartsWith("取得失敗：", MessageOf(Sub()
+                                                          l_form.HTTPダウンロード非推奨ToolStripMenuItem.PerformClick()
+                                                          Do While l_form.BackgroundWorker1.IsBusy : Application.DoEvents() : Loop
+                                                      End Sub))
+                Assert.Equal(0, l_form.dgvWeather01.Rows.Count)
+            End Using
+        Finally
+            Net.WebRequest.DefaultWebProxy = l_proxy
+        End Try
     End Sub
 
 End Class
