@@ -139,7 +139,7 @@ Public Class Calendar
         End If
 
         '月齢
-        If mtRow.moonPhaseEnum <> 4 Then
+        If mtRow.moonPhaseEnum <> Moon.MoonPhaseEnum.None Then
             tip_str = tip_str & mtRow.moonPhaseName & vbCrLf
         End If
 
