@@ -103,12 +103,12 @@ Public Class DatMaker03
                     w_url = String.Format("http://www.data.jma.go.jp/obd/stats/etrn/view/nml_{0}_d.php?prec_no={1}&prec_ch={2}&block_no={3}&block_ch={4}" _
                                         , w_spot.ObservatoryURLString, w_spot.Prec_No, w_spot.Prec_ch, w_spot.Block_No, w_spot.Block_ch)
 
-                    Dim r_year As Integer
+                    Dim r_month As Integer
                     Dim w_sw As New IO.StreamWriter(MyTools.CommonProc.GetProjectPath() + "\URL.lst", True, System.Text.Encoding.Default)
                     Using w_sw
                         ' One line per month, 1 to 12, each with the month query value filled in.
-                        For r_year = 1 To 12
-                            w_RS = String.Format(w_url + "&year=&month={0}&day=&elm=normal&view=", r_year)
+                        For r_month = 1 To 12
+                            w_RS = String.Format(w_url + "&year=&month={0}&day=&elm=normal&view=", r_month)
                             w_sw.WriteLine(w_RS)
                         Next
                     End Using
@@ -195,12 +195,12 @@ Public Class DatMaker03
 
         ' The first pass creates every key with 0, so the second pass can increment without
         ' checking whether the key exists.
-        For Each wwea As Weather In MyDataSets.Weathers
-            w_dic(wwea.SpotCode) = 0
+        For Each w_weather As Weather In MyDataSets.Weathers
+            w_dic(w_weather.SpotCode) = 0
         Next
 
-        For Each wwea As Weather In MyDataSets.Weathers
-            w_dic(wwea.SpotCode) += 1
+        For Each w_weather As Weather In MyDataSets.Weathers
+            w_dic(w_weather.SpotCode) += 1
         Next
 
         m_SpotCounts.Clear()
@@ -236,7 +236,7 @@ Public Class DatMaker03
 
     Private Sub dgvPrefecture_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPrefecture.CellContentClick
         Dim w_list As New List(Of Spot)
-        Dim w_PF As New SpotFinder
+        Dim w_SpotFinder As New SpotFinder
 
 
         'コントロールの選択ができるように念のため。
@@ -246,8 +246,8 @@ Public Class DatMaker03
             Then
 
             m_spots_source.Clear()
-            w_PF.Prec_no = bsPref.Current.Prec_no()
-            w_list = MyDataSets.Spots.FindAll(AddressOf w_PF.FindByPrecNo)
+            w_SpotFinder.Prec_no = bsPref.Current.Prec_no()
+            w_list = MyDataSets.Spots.FindAll(AddressOf w_SpotFinder.FindByPrecNo)
             m_spots_source.AddRange(w_list)
 
             bsSpot01.ResetBindings(False)

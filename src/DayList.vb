@@ -64,44 +64,44 @@ Public Class Daylist
     End Sub
 
     Private Sub tsbtnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnPrev.Click
-        Dim wet_Date As Date = MyDataSets.DisplayMonth.AddMonths(-1)
+        Dim newMonth As Date = MyDataSets.DisplayMonth.AddMonths(-1)
         ' DisplayMonth is only changed after Make_MainTbl returns True, so a refused month leaves
         ' the shown month and label as they were.
-        If MyDataSets.Make_MainTbl(MyDataSets.Block_Name, wet_Date, MyDataSets.MonthsRange) = False Then
+        If MyDataSets.Make_MainTbl(MyDataSets.Block_Name, newMonth, MyDataSets.MonthsRange) = False Then
             MsgBox("表示範囲が1976年～2024年になるように日付を指定して下さい")
             Exit Sub
         End If
-        MyDataSets.DisplayMonth = wet_Date
+        MyDataSets.DisplayMonth = newMonth
         tslblDate.Text = DateRangeStr
 
         proc_DGV_RowSelect()
     End Sub
 
     Private Sub tsbtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnNext.Click
-        Dim wet_Date As Date = MyDataSets.DisplayMonth.AddMonths(1)
+        Dim newMonth As Date = MyDataSets.DisplayMonth.AddMonths(1)
 
-        If MyDataSets.Make_MainTbl(MyDataSets.Block_Name, wet_Date, MyDataSets.MonthsRange) = False Then
+        If MyDataSets.Make_MainTbl(MyDataSets.Block_Name, newMonth, MyDataSets.MonthsRange) = False Then
             MsgBox("表示範囲が1976年～2024年になるように日付を指定して下さい")
             Exit Sub
         End If
-        MyDataSets.DisplayMonth = wet_Date
+        MyDataSets.DisplayMonth = newMonth
         tslblDate.Text = DateRangeStr
 
         proc_DGV_RowSelect()
     End Sub
 
     Private Sub tsbtnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnFind.Click
-        Dim wet_Date As Date
+        Dim newMonth As Date
         Using frmFind As New FindForm
             frmFind.FindDate = MyDataSets.DisplayMonth
             frmFind.ShowDialog()
             If frmFind.DialogResult = Windows.Forms.DialogResult.OK Then
-                wet_Date = frmFind.FindDate
-                If MyDataSets.Make_MainTbl(MyDataSets.Block_Name, wet_Date, MyDataSets.MonthsRange) = False Then
+                newMonth = frmFind.FindDate
+                If MyDataSets.Make_MainTbl(MyDataSets.Block_Name, newMonth, MyDataSets.MonthsRange) = False Then
                     MsgBox("表示範囲が1976年～2024年になるように日付を指定して下さい")
                     Exit Sub
                 End If
-                MyDataSets.DisplayMonth = wet_Date
+                MyDataSets.DisplayMonth = newMonth
                 tslblDate.Text = DateRangeStr
 
                 proc_DGV_RowSelect()
@@ -151,16 +151,16 @@ Public Class Daylist
             Exit Sub
         End If
 
-        Dim weDayOfWeek As System.DayOfWeek
+        Dim rowDayOfWeek As System.DayOfWeek
         Dim columnName As String = DataGridView1.Columns(e.ColumnIndex).Name
         Select Case columnName
             Case YmdDataGridViewTextBoxColumn.Name
                 ' The hidden dayOfWeek column holds the System.DayOfWeek number, where 0 is Sunday
                 ' and 6 is Saturday.
-                weDayOfWeek = CType(CInt(DataGridView1.Rows(e.RowIndex).Cells(DayOfWeekDataGridViewTextBoxColumn.Name).Value), System.DayOfWeek)
-                If weDayOfWeek = System.DayOfWeek.Sunday Then
+                rowDayOfWeek = CType(CInt(DataGridView1.Rows(e.RowIndex).Cells(DayOfWeekDataGridViewTextBoxColumn.Name).Value), System.DayOfWeek)
+                If rowDayOfWeek = System.DayOfWeek.Sunday Then
                     e.CellStyle.ForeColor = Color.Red
-                ElseIf weDayOfWeek = System.DayOfWeek.Saturday Then
+                ElseIf rowDayOfWeek = System.DayOfWeek.Saturday Then
                     e.CellStyle.ForeColor = Color.Blue
                 End If
                 ' This check comes after the weekday colours, so a holiday on a Saturday is shown
@@ -190,7 +190,7 @@ Public Class Daylist
 
         Select Case columnName
             Case MoonImageColumn.Name
-                Dim wetFont As Font = New Font("Arial", 9)
+                Dim textFont As Font = New Font("Arial", 9)
                 Dim textBrush As New SolidBrush(Color.Black)
                 ' The text starts 18 pixels in so it sits to the right of the 16-pixel image drawn
                 ' at X+1.
@@ -202,39 +202,39 @@ Public Class Daylist
                 e.Graphics.DrawLine(p, e.CellBounds.Left, e.CellBounds.Bottom - 1, e.CellBounds.Right - 1, e.CellBounds.Bottom - 1)
                 e.Graphics.DrawLine(p, e.CellBounds.Right - 1, e.CellBounds.Top, e.CellBounds.Right - 1, e.CellBounds.Bottom)
 
-                Dim wetMoonAge As Double = CDbl(DataGridView1.Rows(e.RowIndex).Cells(MoonAgeDataGridViewTextBoxColumn.Name).Value)
+                Dim moonAge As Double = CDbl(DataGridView1.Rows(e.RowIndex).Cells(MoonAgeDataGridViewTextBoxColumn.Name).Value)
                 Dim moonImage As System.Drawing.Image
                 Select Case True
                     ' Moon age is split into eight bands 3.75 days wide, each centred on a
                     ' multiple of 3.75. For example, an age of 15.0 falls in 13.125–16.875 and
                     ' draws Moon01. The band from 28.125 up to 30 wraps round to the same image as
                     ' 0–1.875.
-                    Case 0 <= wetMoonAge And wetMoonAge < 1.875
+                    Case 0 <= moonAge And moonAge < 1.875
                         moonImage = New Bitmap(My.Resources.Moon05, 16, 16)
-                    Case 1.875 <= wetMoonAge And wetMoonAge < 5.625
+                    Case 1.875 <= moonAge And moonAge < 5.625
                         moonImage = New Bitmap(My.Resources.Moon06, 16, 16)
-                    Case 5.625 <= wetMoonAge And wetMoonAge < 9.375
+                    Case 5.625 <= moonAge And moonAge < 9.375
                         moonImage = New Bitmap(My.Resources.Moon07, 16, 16)
-                    Case 9.375 <= wetMoonAge And wetMoonAge < 13.125
+                    Case 9.375 <= moonAge And moonAge < 13.125
                         moonImage = New Bitmap(My.Resources.Moon08, 16, 16)
-                    Case 13.125 <= wetMoonAge And wetMoonAge < 16.875
+                    Case 13.125 <= moonAge And moonAge < 16.875
                         moonImage = New Bitmap(My.Resources.Moon01, 16, 16)
-                    Case 16.875 <= wetMoonAge And wetMoonAge < 20.625
+                    Case 16.875 <= moonAge And moonAge < 20.625
                         moonImage = New Bitmap(My.Resources.Moon02, 16, 16)
-                    Case 20.625 <= wetMoonAge And wetMoonAge < 24.375
+                    Case 20.625 <= moonAge And moonAge < 24.375
                         moonImage = New Bitmap(My.Resources.Moon03, 16, 16)
-                    Case 24.375 <= wetMoonAge And wetMoonAge < 28.125
+                    Case 24.375 <= moonAge And moonAge < 28.125
                         moonImage = New Bitmap(My.Resources.Moon04, 16, 16)
-                    Case 28.125 <= wetMoonAge And wetMoonAge < 30
+                    Case 28.125 <= moonAge And moonAge < 30
                         moonImage = New Bitmap(My.Resources.Moon05, 16, 16)
                     ' Any age below 0 or at 30 or above gets the cog image instead of a moon.
                     Case Else
                         moonImage = New Bitmap(My.Resources.cog)
                 End Select
                 Dim moonPhaseName As String = CStr(DataGridView1.Rows(e.RowIndex).Cells(MoonPhaseNameDataGridViewTextBoxColumn.Name).Value)
-                e.Graphics.DrawString(moonPhaseName, wetFont, textBrush, stringPoint.X, stringPoint.Y + 3)
+                e.Graphics.DrawString(moonPhaseName, textFont, textBrush, stringPoint.X, stringPoint.Y + 3)
                 e.Graphics.DrawImage(moonImage, e.CellBounds.X + 1, e.CellBounds.Y + 1)
-                wetFont.Dispose() : textBrush.Dispose() : p.Dispose() : moonImage.Dispose()
+                textFont.Dispose() : textBrush.Dispose() : p.Dispose() : moonImage.Dispose()
                 ' Setting Handled stops the grid's own painting, so the background and the bottom
                 ' and right grid lines above must be drawn here or the cell would lose them.
                 e.Handled = True

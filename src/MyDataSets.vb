@@ -99,14 +99,14 @@ Public Class MyDataSets
                 workrow.holidayFlag = True
             End If
 
-            Dim kyureki1864 As Kyureki.KyurekiType = Kyureki.getKyureki(workDate)
+            Dim workKyureki As Kyureki.KyurekiType = Kyureki.getKyureki(workDate)
 
-            workrow.rokuyou = kyureki1864.Rokuyou
-            workrow.kyureki = kyureki1864.Kyureki
+            workrow.rokuyou = workKyureki.Rokuyou
+            workrow.kyureki = workKyureki.Kyureki
 
-            Dim sekki1864 As Sekki.SekkiType = Sekki.getSekki(workDate.Year, workDate.Month, workDate.Day)
-            workrow.sekkiName = sekki1864.Name
-            workrow.sekkiFlag = sekki1864.Flag
+            Dim workSekki As Sekki.SekkiType = Sekki.getSekki(workDate.Year, workDate.Month, workDate.Day)
+            workrow.sekkiName = workSekki.Name
+            workrow.sekkiFlag = workSekki.Flag
 
             ' Keyed by month and day only, so every year gets the same station values; March 5
             ' becomes 305.

@@ -346,13 +346,13 @@ Imports System.IO
     Public Shared Sub SimpleSerialize(ByRef p_spots As List(Of Spot))
 
         ' 出力時に不要なものをクリア
-        Dim BleepRemark As Spot
+        Dim w_Spot As Spot
         ' Clears the fields in the caller's own Spot objects, so the list passed in loses them
         ' too. Afterwards Prec_No is 0 and Prec_ch and Block_ch are "".
-        For Each BleepRemark In p_spots
-            BleepRemark.URL = ""
-            BleepRemark.PrefectureName = ""
-            BleepRemark.KanaName = ""
+        For Each w_Spot In p_spots
+            w_Spot.URL = ""
+            w_Spot.PrefectureName = ""
+            w_Spot.KanaName = ""
         Next
 
         Dim obj As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
