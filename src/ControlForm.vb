@@ -88,11 +88,10 @@ Public Class ControlForm
         Dim l_msg As String = "Y's Calendar"
         Dim l_mainTblRow As GarteVioDataSet.mainTblRow
         Dim l_RowsCollection() As DataRow
-        Dim d As Date = Today
 
         ' keyDate is matched as a "yyyy/MM/dd" string. Only exactly one matching row adds details;
         ' zero or several rows leave just the title.
-        l_RowsCollection = MyDataSets.MainTbl.Select("keyDate='" & d.ToString("yyyy/MM/dd") & "'")
+        l_RowsCollection = MyDataSets.MainTbl.Select("keyDate='" & Today.ToString("yyyy/MM/dd") & "'")
         If l_RowsCollection.Length = 1 Then
             l_mainTblRow = CType(l_RowsCollection(0), GarteVioDataSet.mainTblRow)
             l_msg &= vbCrLf & _
